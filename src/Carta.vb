@@ -96,6 +96,40 @@ Public Class Carta
     Private FontPlantin As FontFamily
 #End Region
 
+#Region "Costruttore"
+    ''' <summary>
+    ''' Crea una nuova carta, grande quanto la picture box che la mostra
+    ''' </summary>
+    ''' <param name="pb">La picture box in cui verrà mostrata la carta</param>
+    Public Sub New(ByVal pb As PictureBox)
+        ' Carta da disegnare
+        _Carta = New Bitmap(pb.Width, pb.Height)
+
+        ' Posizioni su carta, per una carta di 328x461 con una cornice di 16 pixel
+        PosColore = New Point(16, 16)
+        PosFlashback = New Point(20, 22)
+        RecNomeCartaCosto = New Rectangle(38, 22, 264, 20)
+        RecIllustrazione = New Rectangle(33, 48, 262, 212)
+        RecTipo = New Rectangle(30, 266, 246, 18)
+        RecEdizione = New Rectangle(280, 266, 20, 18)
+        RecTesto = New Rectangle(34, 290, 260, 100)
+        RecTestoDiColore = RecTesto
+        RecFC = New Rectangle(236, 394, 64, 24)
+        RecAutore = New Rectangle(30, 418, 270, 16)
+        RecCopy = New Rectangle(30, 434, 270, 10)
+
+        ' Immagini e fonts
+        rm = My.Resources.carta.ResourceManager
+        FontMagicMedieval = FormPrincipale.pfc.Families(0)
+        FontPlantin = FormPrincipale.pfc.Families(1)
+        FontTimes = FormPrincipale.pfc.Families(2)
+
+        ' Valori di una carta nuova
+        Costo = ""
+        DimensioneTestoCarta = 14
+    End Sub
+#End Region
+
 #Region "Funzioni Pubbliche"
     ''' <summary>
     ''' Disegna la carta e la ritorna

@@ -620,8 +620,6 @@ Public Class FormPrincipale
             ' example "3" plus nine B plus two L.
             If .Costo.Length >= 12 Then
                 Me.ErrorProvider1.SetError(Me.Nud_Verde, "Costo di lancio troppo lungo")
-            Else
-                Me.ErrorProvider1.SetError(Me.Nud_Verde, String.Empty)
             End If
 
         End With

@@ -1,0 +1,44 @@
+''' <summary>
+''' Le regole su cui poggiano i lavori.
+''' </summary>
+<TestFixture>
+Public Class Regole
+
+    <Test>
+    Public Sub CostoTraStringaEContatori()
+        Dim f = Principale()
+        f.ddl_Colore.SelectedItem = "Oro"
+        CartaDi(f).Costo = "3BBR"
+        Chiama(f, "MostraCosto")
+        Assert.That({f.DDL_Neutro.Text, f.Nud_Bianco.Value, f.Nud_Rosso.Value, f.Nud_Blu.Value}, [Is].EqualTo({"3", 2, 1, 0}))
+        Assert.That(Chiama(f, "GetCosto"), [Is].EqualTo("3BBR"))
+    End Sub
+
+    <Test>
+    Public Sub RidimensionaConservaLaScalaOStira()
+        Dim originale = Tinta(Color.Red, 800, 600)
+        Assert.That(RidimensionaImmagine(originale, 400, 400, True).Size, [Is].EqualTo(New Size(400, 300)))
+        Assert.That(RidimensionaImmagine(originale, 400, 400, False).Size, [Is].EqualTo(New Size(400, 400)))
+    End Sub
+
+    <Test>
+    Public Sub ImmagineInBase64EIndietro()
+        Assert.That(ImageToBase64(Nothing), [Is].Empty)
+        Assert.That(Base64ToImage(""), [Is].Null)
+        Dim img = Base64ToImage(ImageToBase64(Tinta(Color.Blue, 12, 7)))
+        Assert.That(img.Size, [Is].EqualTo(New Size(12, 7)))
+    End Sub
+
+    <Test>
+    Public Sub IlCostoSiFermaAlBordoSinistroDelNome()
+        Dim f = Principale()
+        Dim c = CartaDi(f)
+        Dim senzaCosto = Copia(c.DisegnaCarta())
+        c.Costo = New String("B"c, 9) & New String("L"c, 9) & New String("N"c, 9) & New String("R"c, 9) & New String("V"c, 9)
+        Dim conCosto As Bitmap = c.DisegnaCarta()
+        ' A sinistra della barra del nome, che comincia a 38, e sulla destra dove i simboli ci sono
+        Assert.That(conCosto.GetPixel(28, 30), [Is].EqualTo(senzaCosto.GetPixel(28, 30)))
+        Assert.That(conCosto.GetPixel(295, 30), [Is].Not.EqualTo(senzaCosto.GetPixel(295, 30)))
+    End Sub
+
+End Class

@@ -335,7 +335,7 @@ Public Class Carta
             PosY = RecTesto.Top
 
             ' Spleet del testo per paragrafi e blocchi
-            BlocksTestoCarta = TestoCarta.Split(vbCrLf)
+            BlocksTestoCarta = TestoCarta.Split(vbLf)
 
             For Each BlockTC In BlocksTestoCarta
                 ' Spleet del testo per blocchi

@@ -41,4 +41,24 @@ Public Class Regole
         Assert.That(conCosto.GetPixel(295, 30), [Is].Not.EqualTo(senzaCosto.GetPixel(295, 30)))
     End Sub
 
+    <Test>
+    Public Sub UnACapoNelTestoIniziaUnParagrafo()
+        Dim f = Principale()
+        f.txt_TestoCarta.Text = "Prima riga" & vbLf & "{R} seconda riga"
+        ' libgdiplus a volte misura un'altezza assurda con i caratteri privati (README) e la seconda
+        ' riga cade fuori dalla carta: in quel caso si ridisegna.
+        Dim y As Integer
+        For prova As Integer = 1 To 10
+            Dim carta As Bitmap = f.pb_carta.Image
+            ' Il simbolo rosso, 14 px, va al bordo sinistro del testo (34), sotto la prima riga (290)
+            y = 290
+            Do While y < 390 AndAlso carta.GetPixel(41, y).ToArgb() <> Color.FromArgb(200, 50, 42).ToArgb()
+                y += 1
+            Loop
+            If y < 390 Then Exit For
+            Chiama(f, "GeneraCarta")
+        Next
+        Assert.That(y, [Is].InRange(290 + 14, 389))
+    End Sub
+
 End Class

@@ -149,7 +149,7 @@ Public Class Carta
         Dim RecDiscesa As Rectangle
         Dim sfAutoRidimensionante As StringFormat = New StringFormat(StringFormat.GenericTypographic)
         sfAutoRidimensionante.FormatFlags = StringFormatFlags.MeasureTrailingSpaces
-        sfAutoRidimensionante.FormatFlags = StringFormatFlags.NoWrap
+        sfAutoRidimensionante.FormatFlags = sfAutoRidimensionante.FormatFlags Or StringFormatFlags.NoWrap
         Dim sfMod As StringFormat
         Dim sfNormale As StringFormat
 
@@ -222,6 +222,8 @@ Public Class Carta
                         img = CType(rm.GetObject("Costo" + Simbolo), Image)
                     Case "X"
                         img = CType(rm.GetObject("CostoX"), Image)
+                    Case Else
+                        img = Nothing
                 End Select
 
                 ' Se c'è qualcosa lo disegna
@@ -256,9 +258,11 @@ Public Class Carta
                 If (DimensioneTesto.Width + DimensioneGraficoCosto) <= RecNomeCartaCosto.Width Then
                     Exit For
                 End If
-                FormPrincipale.ErrorProvider1.SetError(FormPrincipale.txt_NomeCarta, "Ridimensionamento automatico impossibile")
-                If Costo <> "" Then
-                    FormPrincipale.ErrorProvider1.SetError(FormPrincipale.Nud_Verde, "Costo di lancio troppo lungo")
+                If N = 16 Then
+                    FormPrincipale.ErrorProvider1.SetError(FormPrincipale.txt_NomeCarta, "Ridimensionamento automatico impossibile")
+                    If Costo <> "" Then
+                        FormPrincipale.ErrorProvider1.SetError(FormPrincipale.Nud_Verde, "Costo di lancio troppo lungo")
+                    End If
                 End If
             Next
             g.DrawString(NomeCarta, Font, Brushes.Black, Rec, sfAutoRidimensionante)
@@ -281,7 +285,7 @@ Public Class Carta
                 If DimensioneTesto.Width <= RecTipo.Width Then
                     Exit For
                 End If
-                FormPrincipale.ErrorProvider1.SetError(FormPrincipale.txt_TipoCarta, "Ridimensionamento automatico impossibile")
+                If N = 14 Then FormPrincipale.ErrorProvider1.SetError(FormPrincipale.txt_TipoCarta, "Ridimensionamento automatico impossibile")
             Next
             g.DrawString(TipoCarta, Font, New SolidBrush(Color.FromArgb(128, 0, 0, 0)), Rec, sfAutoRidimensionante)
             g.DrawString(TipoCarta, Font, New SolidBrush(Color.FromArgb(220, 255, 255, 255)), RecTipo, sfAutoRidimensionante)
@@ -538,7 +542,8 @@ Public Class Carta
             strWriter.Close()
 
         Catch ex As Exception
-            ' The function either returns True or passes the exception to the caller.
+            ' The function either returns True or passes the exception to the caller, with the file closed.
+            If strWriter IsNot Nothing Then strWriter.Close()
             Throw (ex)
         End Try
 
@@ -565,7 +570,11 @@ Public Class Carta
             DisegnaCarta.Save(sFileDaEsportare, ImageCodecInfo, EncoderParameters)
 
         Catch ex As Exception
+            ' As in SalvaCarta, the function either returns True or passes the exception on.
+            Throw (ex)
         End Try
+
+        Return True
     End Function
 
     ''' <summary>
@@ -581,48 +590,53 @@ Public Class Carta
         ' With no resolver, external resources named in the file are not fetched.
         txtReader.XmlResolver = Nothing
 
-        While txtReader.Read
-            NodeName = txtReader.Name
-            Select Case NodeName
-                Case "Bordo"
-                    ' The stored integer is put into the enum with no check that it is one of the
-                    ' defined values.
-                    Bordo = txtReader.ReadElementContentAsInt
-                Case "Illustrazione"
-                    bm = Base64ToImage(txtReader.ReadElementContentAsString)
-                    Illustrazione = bm
-                Case "Colore"
-                    ' Colore was saved as its number, so text like "3" converts back to the
-                    ' matching member.
-                    Colore = txtReader.ReadElementContentAsString
-                Case "FlashBack"
-                    Flashback = txtReader.ReadElementContentAsBoolean
-                Case "NomeCarta"
-                    NomeCarta = txtReader.ReadElementContentAsString
-                Case "Costo"
-                    Costo = txtReader.ReadElementContentAsString
-                Case "TipoCarta"
-                    TipoCarta = txtReader.ReadElementContentAsString
-                Case "Edizione"
-                    bm = Base64ToImage(txtReader.ReadElementContentAsString)
-                    Edizione = bm
-                Case "TestoCarta"
-                    TestoCarta = txtReader.ReadElementContentAsString.Replace("\n", vbCrLf)
-                Case "DimensioneTestoCarta"
-                    DimensioneTestoCarta = txtReader.ReadElementContentAsInt()
-                Case "TestoColore"
-                    TestoColore = txtReader.ReadElementContentAsString.Replace("\n", vbCrLf)
-                Case "VAlignTestoColore"
-                    VAlignTestoColore = txtReader.ReadElementContentAsInt()
-                Case "FC"
-                    FC = txtReader.ReadElementContentAsString
-                Case "Autore"
-                    Autore = txtReader.ReadElementContentAsString
-                Case "AutoreCentrato"
-                    AutoreCentrato = txtReader.ReadElementContentAsBoolean
+        ' The reader is closed also when the file cannot be read, so the file is not left open.
+        Try
+            While txtReader.Read
+                NodeName = txtReader.Name
+                Select Case NodeName
+                    Case "Bordo"
+                        ' The stored integer is put into the enum with no check that it is one of the
+                        ' defined values.
+                        Bordo = txtReader.ReadElementContentAsInt
+                    Case "Illustrazione"
+                        bm = Base64ToImage(txtReader.ReadElementContentAsString)
+                        Illustrazione = bm
+                    Case "Colore"
+                        ' Colore was saved as its number, so text like "3" converts back to the
+                        ' matching member.
+                        Colore = txtReader.ReadElementContentAsString
+                    Case "FlashBack"
+                        Flashback = txtReader.ReadElementContentAsBoolean
+                    Case "NomeCarta"
+                        NomeCarta = txtReader.ReadElementContentAsString
+                    Case "Costo"
+                        Costo = txtReader.ReadElementContentAsString
+                    Case "TipoCarta"
+                        TipoCarta = txtReader.ReadElementContentAsString
+                    Case "Edizione"
+                        bm = Base64ToImage(txtReader.ReadElementContentAsString)
+                        Edizione = bm
+                    Case "TestoCarta"
+                        TestoCarta = txtReader.ReadElementContentAsString.Replace("\n", vbCrLf)
+                    Case "DimensioneTestoCarta"
+                        DimensioneTestoCarta = txtReader.ReadElementContentAsInt()
+                    Case "TestoColore"
+                        TestoColore = txtReader.ReadElementContentAsString.Replace("\n", vbCrLf)
+                    Case "VAlignTestoColore"
+                        VAlignTestoColore = txtReader.ReadElementContentAsInt()
+                    Case "FC"
+                        FC = txtReader.ReadElementContentAsString
+                    Case "Autore"
+                        Autore = txtReader.ReadElementContentAsString
+                    Case "AutoreCentrato"
+                        AutoreCentrato = txtReader.ReadElementContentAsBoolean
 
-            End Select
-        End While
+                End Select
+            End While
+        Finally
+            txtReader.Close()
+        End Try
     End Sub
 
 #End Region

@@ -285,6 +285,8 @@ Public Class FormPrincipale
                 CambiaStatoForm("Salvataggio in errore. Pronto", Cursors.Default)
                 SegnalaErroreGrave(ex.Message)
             End Try
+        Else
+            CambiaStatoForm("Pronto", Cursors.Default)
         End If
 
     End Sub
@@ -324,6 +326,8 @@ Public Class FormPrincipale
                 CambiaStatoForm("Esportazione in errore. Pronto", Cursors.Default)
                 SegnalaErroreGrave(ex.Message)
             End Try
+        Else
+            CambiaStatoForm("Pronto", Cursors.Default)
         End If
 
     End Sub
@@ -403,8 +407,13 @@ Public Class FormPrincipale
         If sFileDaLeggere <> "" Then
 
             ' LeggiCarta fills the existing Carta in place, so a card must already exist here;
-            ' Load builds one with ApriCartaEsistente("") before any file is opened.
-            c.LeggiCarta(sFileDaLeggere)
+            ' Load builds one with ApriCartaEsistente("") before any file is opened. A file that
+            ' cannot be read is reported, and the card keeps what was read before the error.
+            Try
+                c.LeggiCarta(sFileDaLeggere)
+            Catch ex As Exception
+                SegnalaErroreGrave(ex.Message)
+            End Try
 
         Else
 
@@ -685,10 +694,11 @@ Public Class FormPrincipale
         test = test.Substring(0, selectionStart) & strTesto & test.Substring(selectionStart + selectionLength)
         Me.txt_TestoCarta.Text = test
 
-        ' The caret moves past the inserted text, including any padding spaces added.
+        ' The caret moves past the inserted text, including any padding spaces added, and nothing
+        ' stays selected.
         selectionStart = selectionStart + strTesto.Length
         Me.txt_TestoCarta.SelectionStart = selectionStart
-        Me.txt_TestoCarta.SelectionLength = selectionLength
+        Me.txt_TestoCarta.SelectionLength = 0
 
 
     End Sub
@@ -730,6 +740,9 @@ Public Class FormPrincipale
 
 
         End With
+
+        myFont.Dispose()
+        image.Dispose()
 
     End Sub
 
@@ -783,6 +796,7 @@ Public Class FormPrincipale
 
     ''' <summary>
     ''' AddMemoryFont takes a pointer, so the stream bytes are copied into unmanaged memory first.
+    ''' The collection keeps using that memory, so it stays allocated as long as the shared pfc.
     ''' </summary>
     Private Sub AggiungiFont(ByVal fontStream As System.IO.Stream)
 
@@ -794,7 +808,6 @@ Public Class FormPrincipale
         Marshal.Copy(fontData, 0, data, fontStream.Length)
         pfc.AddMemoryFont(data, fontStream.Length)
         fontStream.Close()
-        Marshal.FreeCoTaskMem(data)
 
     End Sub
 

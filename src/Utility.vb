@@ -60,7 +60,7 @@ Public Class Utility
         GraphicsImage.SmoothingMode = Drawing.Drawing2D.SmoothingMode.HighQuality
         GraphicsImage.InterpolationMode = Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
         GraphicsImage.PixelOffsetMode = Drawing.Drawing2D.PixelOffsetMode.HighQuality
-        GraphicsImage.DrawImage(ImmagineDisegnabile, 0, 0)
+        GraphicsImage.DrawImage(ImmagineOriginale, 0, 0, nuovaDimensione.Width, nuovaDimensione.Height)
 
         GraphicsImage.Dispose()
         Return ImmagineDisegnabile

@@ -49,6 +49,27 @@ Friend Module Aiuto
         Return b
     End Function
 
+    Friend UltimoMessaggio As String
+
+    ''' <summary>
+    ''' Chiude il prossimo messaggio che il programma mostra, e ne tiene il titolo in UltimoMessaggio.
+    ''' </summary>
+    Friend Sub ChiudiIlProssimoMessaggio()
+        UltimoMessaggio = Nothing
+        Dim orologio As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler orologio.Tick, Sub()
+                                      For Each finestra As Form In Application.OpenForms
+                                          If finestra.Modal Then
+                                              orologio.Stop()
+                                              UltimoMessaggio = finestra.Text
+                                              finestra.Close()
+                                              Exit For
+                                          End If
+                                      Next
+                                  End Sub
+        orologio.Start()
+    End Sub
+
     Friend Function FileTemporaneo(ByVal estensione As String) As String
         Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & estensione)
     End Function

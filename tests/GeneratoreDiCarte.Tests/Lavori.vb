@@ -32,6 +32,16 @@ Public Class Lavori
         Assert.That(f.txt_TestoCarta.Lines, [Is].EqualTo({"Volare", "Rapidità"}))
         Assert.That(f.tb_FontTesto.Value, [Is].EqualTo(16))
         Assert.That(f.txt_FC.Text, [Is].EqualTo("5/5"))
+
+        ' Un file rovinato è segnalato, la carta resta modificabile e il file non resta aperto
+        IO.File.WriteAllText(percorso, "<Carta>" & vbLf & "<NomeCarta>Lupo</NomeCarta>" & vbLf & "<Bordo>")
+        ChiudiIlProssimoMessaggio()
+        Chiama(f, "ApriCartaEsistente", percorso)
+        Assert.That(UltimoMessaggio, [Is].EqualTo("Errore non gestito"))
+        Assert.That(f.Cursor, [Is].EqualTo(Cursors.Default))
+        f.txt_NomeCarta.Text = "orso"
+        Assert.That(CartaDi(f).NomeCarta, [Is].EqualTo("Orso"))
+        IO.File.WriteAllText(percorso, "")
     End Sub
 
     <Test>
@@ -159,6 +169,8 @@ Public Class Lavori
 
         Dim letta As New Carta(f.pb_carta)
         letta.LeggiCarta(percorso)
+        ' La carta letta si può salvare sullo stesso file
+        Assert.That(letta.SalvaCarta(percorso), [Is].True)
         Assert.That(letta.Bordo, [Is].EqualTo(Carta.Bordi.Oro))
         Assert.That(letta.Colore, [Is].EqualTo(Carta.Colori.Verde))
         Assert.That(CInt(letta.VAlignTestoColore), [Is].EqualTo(-2))
@@ -179,6 +191,8 @@ Public Class Lavori
             Assert.That(img.RawFormat.Guid, [Is].EqualTo(Imaging.ImageFormat.Jpeg.Guid))
             Assert.That(img.Size, [Is].EqualTo(f.pb_carta.Size))
         End Using
+        ' Un percorso che non si può scrivere è un errore, non un'esportazione riuscita
+        Assert.That(Sub() CartaDi(f).EsportaCarta(IO.Path.Combine(percorso, "carta.jpg")), Throws.Exception)
     End Sub
 
     <Test>

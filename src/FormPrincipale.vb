@@ -653,7 +653,7 @@ Public Class FormPrincipale
         'Inserisce il testo al cursore, aggiungendo uno spazio prima e dopo se serve
         Dim cCaratterePrima As Char
         Dim cCaratterePoi As Char
-        Dim test As String = Me.txt_TestoCarta.Text
+        Dim testo As String = Me.txt_TestoCarta.Text
         Dim selectionStart As Integer
         Dim selectionLength As Integer
 
@@ -663,11 +663,11 @@ Public Class FormPrincipale
         ' Char defaults to vbNullChar, so a caret at the start or end of the text leaves these
         ' neighbours as vbNullChar. The checks below use that.
         If selectionStart > 0 Then
-            cCaratterePrima = test.Substring(selectionStart - 1, 1)
+            cCaratterePrima = testo.Substring(selectionStart - 1, 1)
         End If
 
-        If selectionStart + selectionLength < test.Length Then
-            cCaratterePoi = test.Substring(selectionStart + selectionLength, 1)
+        If selectionStart + selectionLength < testo.Length Then
+            cCaratterePoi = testo.Substring(selectionStart + selectionLength, 1)
         End If
 
         ' No space is added at the start of the text, after a line feed, after a space or after
@@ -691,8 +691,8 @@ Public Class FormPrincipale
         End Select
 
         ' Any selected text is replaced by the symbol.
-        test = test.Substring(0, selectionStart) & strTesto & test.Substring(selectionStart + selectionLength)
-        Me.txt_TestoCarta.Text = test
+        testo = testo.Substring(0, selectionStart) & strTesto & testo.Substring(selectionStart + selectionLength)
+        Me.txt_TestoCarta.Text = testo
 
         ' The caret moves past the inserted text, including any padding spaces added, and nothing
         ' stays selected.
@@ -773,9 +773,9 @@ Public Class FormPrincipale
     End Sub
     Private Sub cmd_ScaricaImmagine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ScaricaEdizione.Click, cmd_ScaricaIllustrazione.Click
         'Scarica edizione ed illustrazione
-        Dim pctb As Button = CType(sender, Button)
+        Dim btn As Button = CType(sender, Button)
 
-        Select Case pctb.Name
+        Select Case btn.Name
             Case Is = Me.cmd_ScaricaIllustrazione.Name
                 Me.pb_Illustrazione.Image = Nothing
             Case Is = Me.cmd_ScaricaEdizione.Name

@@ -145,8 +145,6 @@ Public Class Carta
         Dim g As Graphics
         Dim Font As Font = Nothing
         Dim N As Integer
-        Dim TestoDiColore As Boolean = False
-        Dim RecDiscesa As Rectangle
         Dim sfAutoRidimensionante As StringFormat = New StringFormat(StringFormat.GenericTypographic)
         sfAutoRidimensionante.FormatFlags = StringFormatFlags.MeasureTrailingSpaces
         sfAutoRidimensionante.FormatFlags = sfAutoRidimensionante.FormatFlags Or StringFormatFlags.NoWrap
@@ -584,7 +582,6 @@ Public Class Carta
     Public Sub LeggiCarta(ByVal sFileDaLeggere As String)
         Dim txtReader As XmlTextReader
         Dim NodeName As String
-        Dim bm As Bitmap
 
         txtReader = New XmlTextReader(sFileDaLeggere)
         ' With no resolver, external resources named in the file are not fetched.
@@ -600,8 +597,7 @@ Public Class Carta
                         ' defined values.
                         Bordo = txtReader.ReadElementContentAsInt
                     Case "Illustrazione"
-                        bm = Base64ToImage(txtReader.ReadElementContentAsString)
-                        Illustrazione = bm
+                        Illustrazione = Base64ToImage(txtReader.ReadElementContentAsString)
                     Case "Colore"
                         ' Colore was saved as its number, so text like "3" converts back to the
                         ' matching member.
@@ -615,8 +611,7 @@ Public Class Carta
                     Case "TipoCarta"
                         TipoCarta = txtReader.ReadElementContentAsString
                     Case "Edizione"
-                        bm = Base64ToImage(txtReader.ReadElementContentAsString)
-                        Edizione = bm
+                        Edizione = Base64ToImage(txtReader.ReadElementContentAsString)
                     Case "TestoCarta"
                         TestoCarta = txtReader.ReadElementContentAsString.Replace("\n", vbCrLf)
                     Case "DimensioneTestoCarta"

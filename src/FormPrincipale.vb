@@ -45,7 +45,7 @@ Public Class FormPrincipale
 
         ' Only a single argument is treated as a card file to open.
         If My.Application.CommandLineArgs.Count = 1 Then
-            ApriCartaEsistente(My.Application.CommandLineArgs.Item(0).ToString)
+            ApriCartaEsistente(My.Application.CommandLineArgs.Item(0))
         End If
 
         ConnessioneInternet = System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable
@@ -521,7 +521,7 @@ Public Class FormPrincipale
 
         Dim strCosto As String = ""
 
-        strCosto += CStr(Me.DDL_Neutro.Text)
+        strCosto += Me.DDL_Neutro.Text
 
         If Me.Nud_Bianco.Value <> 0 Then
             strCosto += Replace(Space(CInt(Me.Nud_Bianco.Value)), " ", "B")

@@ -518,7 +518,7 @@ Public Class Carta
             txtWriter.WriteStartElement("VAlignTestoColore")
             txtWriter.WriteString(CInt(VAlignTestoColore))
             txtWriter.WriteEndElement()
-            ' - Il flesh craft
+            ' - La forza e la costituzione
             txtWriter.WriteStartElement("FC")
             txtWriter.WriteString(FC)
             txtWriter.WriteEndElement()

@@ -395,7 +395,7 @@ Public Class FormPrincipale
 #Region "Metodi per mappare/valorizzare dati a video"
 
     Private Sub ApriCartaEsistente(ByVal sFileDaLeggere As String)
-        'Gestione apertures carta, sia da file che da nuova
+        'Gestione apertura carta, sia da file che da nuova
 
         CambiaStatoForm("Caricamento...", Cursors.WaitCursor)
 
